@@ -70,7 +70,7 @@ Partial Class Form3
         'ExtractBindingNavigator
         '
         Me.ExtractBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
-        Me.ExtractBindingNavigator.BindingSource = Me.ExtractBindingSource
+        Me.ExtractBindingNavigator.BindingSource = Me.ExtractBindingSource1
         Me.ExtractBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.ExtractBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.ExtractBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ExtractBindingNavigatorSaveItem})
@@ -215,6 +215,7 @@ Partial Class Form3
         'ExtractDataGridView
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ExtractDataGridView.AllowUserToAddRows = False
         Me.ExtractDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.ExtractDataGridView.AutoGenerateColumns = False
         Me.ExtractDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(1, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(81, Byte), Integer))
