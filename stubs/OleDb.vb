@@ -12,10 +12,7 @@ Namespace Global.System.Data.OleDb
         Friend ReadOnly Sqlite As New SqliteConnection
         Private File As String
 
-        Public Property ConnectionString() As String
-            Get
-                Return Sqlite.ConnectionString
-            End Get
+        Public WriteOnly Property ConnectionString() As String
             Set(ByVal value As String)
                 Dim jet As New Common.DbConnectionStringBuilder With {.ConnectionString = value}
                 File = CStr(jet("Data Source"))
