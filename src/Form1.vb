@@ -58,8 +58,8 @@ Public Class Form1
         ' use the same clock. Timer4 fires every 300000 ms, so an exact match is rare and the
         ' one-hour window below catches the rest.
         Dim tUTC As Integer = CInt((d - dStart).TotalSeconds)
+        Dim Myconnection As New OleDb.OleDbConnection
         Try
-            Dim Myconnection As New OleDb.OleDbConnection
             Myconnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Brain.mdb"
 
             Dim Mycommand As New OleDb.OleDbCommand
@@ -79,7 +79,7 @@ Public Class Form1
                     Dim tmp_sn As Integer
                     tmp_sn = CInt(MyDataSet.Tables(0).Rows(x)("sn"))
                     If tmp_sn = tUTC Then
-                        Form5.TextBox1.Text = CStr(MyDataSet.Tables(0).Rows(x)("content"))
+                        Form5.TextBox1.Text &= CStr(MyDataSet.Tables(0).Rows(x)("content")) & vbCrLf
                         Form5.Show()
                         Dim sql As String = "delete * from bp_task_queue where sn=" & CStr(tmp_sn)
                         Dim Mycommand2 As New Data.OleDb.OleDbCommand(sql, Myconnection)
@@ -94,7 +94,7 @@ Public Class Form1
                         Dim gom As Integer = tUTC - tmp_sn
                         If gom > 0 Then
                             If gom < 3600 Then
-                                Form5.TextBox1.Text = CStr(MyDataSet.Tables(0).Rows(x)("content"))
+                                Form5.TextBox1.Text &= CStr(MyDataSet.Tables(0).Rows(x)("content")) & vbCrLf
                                 Form5.Show()
                                 Dim sql As String = "delete * from bp_task_queue where sn=" & CStr(tmp_sn)
                                 Dim Mycommand2 As New Data.OleDb.OleDbCommand(sql, Myconnection)
@@ -109,9 +109,10 @@ Public Class Form1
                 Next
             End If
 
-            Myconnection.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            Myconnection.Close()
         End Try
 
     End Sub
@@ -126,6 +127,7 @@ Public Class Form1
         Dim respon As System.Net.WebResponse
         Try
             respon = httpReq.GetResponse()
+            respon.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
