@@ -14,8 +14,8 @@ Public Class Form2
         Dim dStart As New System.DateTime(1970, 1, 1, 0, 0, 0)
         ' sn uses Timer4's clock: whole seconds since 1970 UTC.
         Dim sn As Integer = CInt((d - dStart).TotalSeconds)
+        Dim Myconnection As New OleDb.OleDbConnection
         Try
-            Dim Myconnection As New OleDb.OleDbConnection
             Myconnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Brain.mdb"
 
             Dim Mycommand As New OleDb.OleDbCommand("insert into extract (title, content) values (?, ?)", Myconnection)
@@ -27,10 +27,11 @@ Public Class Form2
             Myconnection.Open()
             Mycommand.ExecuteNonQuery()
             Mycommand2.ExecuteNonQuery()
-            Myconnection.Close()
             Me.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            Myconnection.Close()
         End Try
     End Sub
 End Class
