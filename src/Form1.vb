@@ -10,11 +10,11 @@ Public Class Form1
         Dim y As Integer = Control.MousePosition.Y
         ' The hot zone starts one bar width left of the form. When hidden, the form sits at x =
         ' screen width, so the zone is the strip where the bar reappears.
-        Dim xx As Integer = Me.Location.X - Me.Size.Width
-        Dim yy As Integer = Me.Location.Y
-        Dim xxx As Integer = Me.Location.Y + Me.Size.Height
-        If x <= Screen.PrimaryScreen.Bounds.Width And x >= xx Then
-            If y <= xxx And y >= yy Then
+        Dim zoneLeft As Integer = Me.Location.X - Me.Size.Width
+        Dim zoneTop As Integer = Me.Location.Y
+        Dim zoneBottom As Integer = Me.Location.Y + Me.Size.Height
+        If x <= Screen.PrimaryScreen.Bounds.Width And x >= zoneLeft Then
+            If y <= zoneBottom And y >= zoneTop Then
                 Me.SetDesktopLocation(Screen.PrimaryScreen.Bounds.Width - Me.Size.Width, Screen.PrimaryScreen.Bounds.Height - 130)
 
                 Timer2.Enabled = True
