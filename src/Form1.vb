@@ -72,8 +72,6 @@ Public Class Form1
             MyAdapter.Fill(MyDataSet, "bp_task_queue")
             If MyDataSet.Tables.Count > 0 Then
 
-                Dim tmp_array() As String
-                ReDim tmp_array(MyDataSet.Tables(0).Rows.Count - 1)
                 Dim x As Integer
                 For x = 0 To MyDataSet.Tables(0).Rows.Count - 1
                     Dim tmp_sn As Integer
@@ -87,19 +85,19 @@ Public Class Form1
                         ' the DataSet.
                         Mycommand2.ExecuteNonQuery()
                     Else
-                        ' gom is how many seconds ago the memo fell due. Memos less than an hour
+                        ' secondsLate is how many seconds ago the memo fell due. Memos less than an hour
                         ' late are shown and removed. Those more than 518400 seconds (six days)
                         ' late are removed without being shown. Memos in between, or still in the
                         ' future, stay queued.
-                        Dim gom As Integer = tUTC - tmp_sn
-                        If gom > 0 Then
-                            If gom < 3600 Then
+                        Dim secondsLate As Integer = tUTC - tmp_sn
+                        If secondsLate > 0 Then
+                            If secondsLate < 3600 Then
                                 Form5.TextBox1.Text &= CStr(MyDataSet.Tables(0).Rows(x)("content")) & vbCrLf
                                 Form5.Show()
                                 Dim sql As String = "delete * from bp_task_queue where sn=" & CStr(tmp_sn)
                                 Dim Mycommand2 As New Data.OleDb.OleDbCommand(sql, Myconnection)
                                 Mycommand2.ExecuteNonQuery()
-                            ElseIf gom > 518400 Then
+                            ElseIf secondsLate > 518400 Then
                                 Dim sql As String = "delete * from bp_task_queue where sn=" & CStr(tmp_sn)
                                 Dim Mycommand2 As New Data.OleDb.OleDbCommand(sql, Myconnection)
                                 Mycommand2.ExecuteNonQuery()
