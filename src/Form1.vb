@@ -122,10 +122,10 @@ Public Class Form1
 
 
         Dim httpReq As System.Net.WebRequest = System.Net.WebRequest.Create(httpURL)
-        Dim respon As System.Net.WebResponse
+        Dim response As System.Net.WebResponse
         Try
-            respon = httpReq.GetResponse()
-            respon.Close()
+            response = httpReq.GetResponse()
+            response.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
